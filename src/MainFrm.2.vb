@@ -531,11 +531,11 @@ Partial Public Class MainFrm
     ''' This file routes only drag-enter and drop for cl1. As with the squares, the sender itself is
     ''' passed as board.
     ''' </summary>
-    Private Sub cl1_DragEnter(sender As Object, e As DragEventArgs) Handles cl1.DragEnter
+    Private Sub cl1_DragEnter(sender As Object, e As DragEventArgs) Handles BoardLane1.DragEnter
         Dim board = DirectCast(sender, PictureBox)
         DoBoardDragEnter(sender, e, board)
     End Sub
-    Private Sub cl1_DragDrop(sender As Object, e As DragEventArgs) Handles cl1.DragDrop
+    Private Sub cl1_DragDrop(sender As Object, e As DragEventArgs) Handles BoardLane1.DragDrop
         ' board is the dragged PictureBox from the drag data and target is cl1. board is Nothing
         ' when the data holds no PictureBox.
         Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)

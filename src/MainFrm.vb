@@ -249,12 +249,12 @@ Partial Public Class MainFrm
     End Sub
 
 
-    Private Sub c12_DragEnter(sender As Object, e As DragEventArgs) Handles c12.DragEnter
+    Private Sub c12_DragEnter(sender As Object, e As DragEventArgs) Handles Square12.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub c12_DragDrop(sender As Object, e As DragEventArgs) Handles c12.DragDrop
+    Private Sub c12_DragDrop(sender As Object, e As DragEventArgs) Handles Square12.DragDrop
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
