@@ -207,6 +207,8 @@ Module Init
     End Sub
     Public Sub SetupNewGame()
         ResetBoard()
+        GameStage = "Running"
+        CurrentPlayer = 0
         PlayerSequence(0).XtraTurnAllowed = False
         PlayerSequence(1).XtraTurnAllowed = False
         ' Set after ResetBoard, which shows the grey horse.
@@ -222,7 +224,7 @@ Module Init
         MainFrm.pctCurrPlayer.Select()
         MainFrm.lst_log.Items.Clear()
         Bericht("Game on", 1)
-        ' CurrentPlayer is not reset here, so whichever player it points to takes the first spin.
+        ' CurrentPlayer is reset above, so blue, player 0, takes the first spin.
         Select Case PlayerSequence(CurrentPlayer).myTypeOfPlayer
             Case HumanOpponent
                 MainFrm.txt_info.Text = PlayerSequence(CurrentPlayer).myAlias & ", move the Spinner-Die."

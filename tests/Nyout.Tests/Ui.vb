@@ -18,12 +18,18 @@ Friend Module Ui
                         Do
                             Dim job As Action = Nothing
                             If Jobs.TryTake(job, 10) Then
+                                ' A box that no test answers is closed after a while, so that the
+                                ' test fails instead of waiting on it.
+                                Dim watchdog As New Timer With {.Interval = 10000}
+                                AddHandler watchdog.Tick, Sub() Application.OpenForms.OfType(Of Form)().Where(Function(box) box.Modal).ToList().ForEach(Sub(box) box.Close())
+                                watchdog.Start()
                                 Try
                                     job()
                                     Results.Add(Nothing)
                                 Catch ex As Exception
                                     Results.Add(ex)
                                 End Try
+                                watchdog.Dispose()
                             End If
                             Application.DoEvents()
                         Loop
