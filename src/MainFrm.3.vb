@@ -369,8 +369,13 @@ Partial Public Class MainFrm
             If IO.File.Exists(pdfPath) Then
                 ' Process.Start with a document path opens it in the program associated with .pdf
                 ' files on this machine. A missing association raises an exception, which the
-                ' Catch below reports.
-                Process.Start(pdfPath)
+                ' Catch below reports. Mono hands no document on to the desktop's opener, so
+                ' under Unix xdg-open is started with the path.
+                If Environment.OSVersion.Platform = PlatformID.Unix Then
+                    Process.Start("xdg-open", """" & pdfPath & """")
+                Else
+                    Process.Start(pdfPath)
+                End If
             Else
                 MsgBox("PDF file not found", vbInformation, "The game says:")
             End If

@@ -116,6 +116,10 @@ Partial Public Class MainFrm
         End If
     End Sub
 
+    Private Sub btn_clear_Click(sender As Object, e As EventArgs) Handles btn_clear.Click
+        lst_log.Items.Clear()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         GenerateVeldenDefinitie()
     End Sub
