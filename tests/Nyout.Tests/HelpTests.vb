@@ -77,4 +77,43 @@ Public Class HelpTests
         End Try
         Assert.Equal("The game says:", caption)
     End Sub
+
+    <Fact>
+    Public Sub AboutNyoutShowsTitleAndVersionUntilOk()
+        Dim about As frmAbout = Nothing
+        Dim title = "", version = ""
+        Ui.Run(
+            Sub()
+                Dim form = Ui.NewMainForm()
+                Ui.Answer("OK",
+                    Sub(box)
+                        about = TryCast(box, frmAbout)
+                        title = about.lbl_title.Text
+                        version = about.lbl_version.Text
+                    End Sub)
+                form.AboutAgonTheQueensGuardsToolStripMenuItem.PerformClick()
+            End Sub)
+        Dim info As New ApplicationServices.AssemblyInfo(GetType(frmAbout).Assembly)
+        Assert.Equal(info.Title, title)
+        Assert.Equal("Version " & info.Version.ToString(), version)
+        Assert.False(about.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AboutFinkelNamesHimUntilOk()
+        Dim note As Finkel = Nothing
+        Dim text = ""
+        Ui.Run(
+            Sub()
+                Dim form = Ui.NewMainForm()
+                Ui.Answer("OK",
+                    Sub(box)
+                        note = TryCast(box, Finkel)
+                        text = note.lbl_finkel.Text
+                    End Sub)
+                form.ToolStripMenuItem3.PerformClick()
+            End Sub)
+        Assert.Contains("Irving Finkel", text)
+        Assert.False(note.Visible)
+    End Sub
 End Class
