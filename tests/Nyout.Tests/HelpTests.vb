@@ -87,7 +87,7 @@ Public Class HelpTests
                 Dim form = Ui.NewMainForm()
                 Ui.Answer("OK",
                     Sub(box)
-                        about = TryCast(box, frmAbout)
+                        about = DirectCast(box, frmAbout)
                         title = about.lbl_title.Text
                         version = about.lbl_version.Text
                     End Sub)
@@ -108,7 +108,7 @@ Public Class HelpTests
                 Dim form = Ui.NewMainForm()
                 Ui.Answer("OK",
                     Sub(box)
-                        note = TryCast(box, Finkel)
+                        note = DirectCast(box, Finkel)
                         text = note.lbl_finkel.Text
                     End Sub)
                 form.ToolStripMenuItem3.PerformClick()
