@@ -273,7 +273,7 @@ Module MainMod
                         ' A horse reaching "c1" is finished at once and counts toward the win
                         ' check below.
                         Pawns(i).Finished = True
-                        Pawns(i).MyFinishLocation.Tag = Pawns(i).MyBaseLocation
+                        Pawns(i).MyFinishLocation.Tag = Pawns(i).MyBaseLocation.Name
                         SetCellImage(Pawns(i).MyFinishLocation, 0)
                         sender.tag = ""
                     End If
@@ -311,7 +311,7 @@ Module MainMod
                 MainFrm.Label1.Visible = False
                 MainFrm.pb_crown.Visible = True
                 MainFrm.txt_info.Text = "Game Over"
-                GameStage = "idle"
+                GameStage = "Idle"
                 Waiting4Selection = False
                 MsgBox(PlayerSequence(CurrentPlayer).myAlias & " has finished the Game.", MsgBoxStyle.Information, "Game Over")
                 Exit Sub

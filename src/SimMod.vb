@@ -120,7 +120,8 @@ Module SimMod
         'Voor alle Pawns blauw en geel , waarde optellen
         For MyPawn As Integer = 0 To SimPawns.Length - 1
             ' InStr returns 0 when "stable" is not in the name. Only pawns that are not finished
-            ' and not in a stable get a new field value here.
+            ' and not in a stable get a field value here; the others add nothing.
+            MyValue = 0
             If Not SimPawns(MyPawn).Finished And InStr(SimPawns(MyPawn).MyCurrentLocation.Name, "stable") = 0 Then
                 ' Every pawn on a cell counts the whole stack. Two pawns on c5 each add 50 * 2, so
                 ' 200 in total.

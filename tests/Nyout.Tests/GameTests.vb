@@ -132,6 +132,7 @@ Public Class GameTests
                 Assert.NotNull(form.pb_meadow1.Image)
                 Assert.True(form.pb_crown.Visible)
                 Assert.Equal("Game Over", form.txt_info.Text)
+                Assert.Equal("Idle", Init.GameStage)
             End Sub)
     End Sub
 
@@ -150,6 +151,14 @@ Public Class GameTests
                 Assert.Same(form.cmidden, Init.Pawns(0).MyCurrentLocation)
                 Assert.Same(form.Square2, Init.Pawns(1).MyCurrentLocation)
                 Assert.Equal(1, Init.CurrentPlayer)
+                ' Horses in the stables add nothing to the ranking: with one horse on c6 and a 1,
+                ' the way into the cross is worth more than a new horse on c2.
+                form = NewGame()
+                Init.PlayerSequence(0).myTypeOfPlayer = Init.ComputerOpponent
+                Place(0, form.Square6)
+                Init.MovenPlaces = 1
+                MainMod.ProcessThisTurn()
+                Assert.Same(form.BoardLane1, Init.Pawns(0).MyCurrentLocation)
             End Sub)
     End Sub
 
