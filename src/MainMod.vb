@@ -430,7 +430,9 @@ Module MainMod
 
                     If Inx <> -1 Then
 
-                        msg &= "Destination : " & Pawns(Inx).Destination.Name & vbNewLine
+                        If Not Pawns(Inx).Destination Is Nothing Then
+                            msg &= "Destination : " & Pawns(Inx).Destination.Name & vbNewLine
+                        End If
                         If Not Pawns(Inx).Destination2 Is Nothing Then
                             msg &= "Destination2 : " & Pawns(Inx).Destination2.Name & vbNewLine
                         End If
@@ -715,6 +717,7 @@ Module MainMod
                     tmp = ""
                 End If
 
+                rdr.Close()
                 .Dispose()
             End With
 
