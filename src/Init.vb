@@ -161,7 +161,7 @@ Module Init
                             Exit For
                         ' "finish" maps onto cell c10, not onto a meadow field.
                         Case "finish"
-                            Bestemming = MainFrm.Square10
+                            Bestemming = MainFrm.c10
                         Case Else
                             Bestemming = TryCast(MainFrm.Controls(DestinationName), PictureBox)
                     End Select

@@ -4,90 +4,90 @@ Partial Public Class MainFrm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' BoardLane1 forwards mouse events and DragLeave from this file.
+    ''' cl1 forwards mouse events and DragLeave from this file.
     ''' </summary>
-    Private Sub cl1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardLane1.MouseMove
+    Private Sub cl1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cl1.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub cl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardLane1.MouseDown
+    Private Sub cl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cl1.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub cl1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardLane1.MouseEnter
+    Private Sub cl1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cl1.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub cl1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardLane1.MouseLeave
+    Private Sub cl1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cl1.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub cl1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardLane1.DragLeave
-        ' The parentheses pass BoardLane1 by value, so a ByRef parameter in DoBoardDragLeave
+    Private Sub cl1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cl1.DragLeave
+        ' The parentheses pass cl1 by value, so a ByRef parameter in DoBoardDragLeave
         ' cannot reassign this field. The other DragLeave handlers wrap their control the same
         ' way.
-        DoBoardDragLeave(sender, e, (BoardLane1))
+        DoBoardDragLeave(sender, e, (cl1))
     End Sub
 
     ''' <summary>
     ''' Drop targets on the board forward DragEnter with sender as the target control.
     ''' </summary>
-    Private Sub cb1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardBank1.DragEnter
+    Private Sub cb1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cb1.DragEnter
         DoBoardDragEnter(sender, e, sender)
     End Sub
 
-    Private Sub cb1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardBank1.DragDrop
+    Private Sub cb1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cb1.DragDrop
         ' GetData returns the dragged PictureBox, or Nothing when the drag carries no data in that
         ' format. sender is passed twice, once as the event source and once as the drop target.
         DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
-    Private Sub cb1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardBank1.MouseMove
+    Private Sub cb1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb1.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub cb1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardBank1.MouseDown
+    Private Sub cb1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb1.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub cb1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank1.MouseEnter
+    Private Sub cb1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb1.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub cb1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank1.MouseLeave
+    Private Sub cb1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb1.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub cb1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank1.DragLeave
-        DoBoardDragLeave(sender, e, (BoardBank1))
+    Private Sub cb1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb1.DragLeave
+        DoBoardDragLeave(sender, e, (cb1))
     End Sub
 
-    Private Sub cb2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardBank2.DragEnter
+    Private Sub cb2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cb2.DragEnter
         DoBoardDragEnter(sender, e, sender)
     End Sub
 
-    Private Sub cb2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardBank2.DragDrop
+    Private Sub cb2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cb2.DragDrop
         DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
-    Private Sub cb2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardBank2.MouseMove
+    Private Sub cb2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb2.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub cb2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardBank2.MouseDown
+    Private Sub cb2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb2.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub cb2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank2.MouseEnter
+    Private Sub cb2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb2.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub cb2MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank2.MouseLeave
+    Private Sub cb2MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb2.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub cb2_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardBank2.DragLeave
-        DoBoardDragLeave(sender, e, (BoardBank2))
+    Private Sub cb2_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb2.DragLeave
+        DoBoardDragLeave(sender, e, (cb2))
     End Sub
 
     Private Sub cmidden_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cmidden.DragEnter
@@ -118,88 +118,88 @@ Partial Public Class MainFrm
         DoBoardDragLeave(sender, e, (cmidden))
     End Sub
 
-    Private Sub c19_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare19.DragEnter
+    Private Sub c19_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c19.DragEnter
         DoBoardDragEnter(sender, e, sender)
     End Sub
 
-    Private Sub c19_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare19.DragDrop
+    Private Sub c19_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c19.DragDrop
         DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
-    Private Sub c19_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare19.MouseMove
+    Private Sub c19_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c19.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c19_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare19.MouseDown
+    Private Sub c19_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c19.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c19_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare19.MouseEnter
+    Private Sub c19_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles c19.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c19MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare19.MouseLeave
+    Private Sub c19MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c19.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c19_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare19.DragLeave
-        DoBoardDragLeave(sender, e, (BoardSquare19))
+    Private Sub c19_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c19.DragLeave
+        DoBoardDragLeave(sender, e, (c19))
     End Sub
 
-    Private Sub c20_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare20.DragEnter
+    Private Sub c20_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c20.DragEnter
         DoBoardDragEnter(sender, e, sender)
     End Sub
 
-    Private Sub c20_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare20.DragDrop
+    Private Sub c20_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c20.DragDrop
         DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
-    Private Sub c20_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare20.MouseMove
+    Private Sub c20_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c20.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c20_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare20.MouseDown
+    Private Sub c20_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c20.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c20_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare20.MouseEnter
+    Private Sub c20_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles c20.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c20MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare20.MouseLeave
+    Private Sub c20MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c20.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c20_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare20.DragLeave
-        DoBoardDragLeave(sender, e, (BoardSquare20))
+    Private Sub c20_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c20.DragLeave
+        DoBoardDragLeave(sender, e, (c20))
     End Sub
 
-    Private Sub c1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare1.DragEnter
+    Private Sub c1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c1.DragEnter
         DoBoardDragEnter(sender, e, sender)
     End Sub
 
-    Private Sub c1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BoardSquare1.DragDrop
+    Private Sub c1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles c1.DragDrop
         DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
-    Private Sub c1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare1.MouseMove
+    Private Sub c1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c1.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BoardSquare1.MouseDown
+    Private Sub c1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c1.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare1.MouseEnter
+    Private Sub c1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare1.MouseLeave
+    Private Sub c1MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoardSquare1.DragLeave
-        DoBoardDragLeave(sender, e, (BoardSquare1))
+    Private Sub c1_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles c1.DragLeave
+        DoBoardDragLeave(sender, e, (c1))
     End Sub
 
     ''' <summary>

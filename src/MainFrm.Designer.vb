@@ -37,36 +37,36 @@ Partial Class MainFrm
     Friend WithEvents pb_stable6 As PictureBox
     Friend WithEvents pb_stable7 As PictureBox
     Friend WithEvents pb_stable8 As PictureBox
-    Friend WithEvents BoardSquare1 As PictureBox
-    Friend WithEvents BoardSquare20 As PictureBox
-    Friend WithEvents BoardSquare19 As PictureBox
+    Friend WithEvents c1 As PictureBox
+    Friend WithEvents c20 As PictureBox
+    Friend WithEvents c19 As PictureBox
     Friend WithEvents cmidden As PictureBox
-    Friend WithEvents BoardBank2 As PictureBox
-    Friend WithEvents BoardBank1 As PictureBox
-    Friend WithEvents BoardLane1 As PictureBox
-    Friend WithEvents RightCell2 As PictureBox
-    Friend WithEvents OuterCell1 As PictureBox
-    Friend WithEvents OuterCell2 As PictureBox
-    Friend WithEvents Square18 As PictureBox
-    Friend WithEvents Square6 As PictureBox
-    Friend WithEvents Square5 As PictureBox
-    Friend WithEvents Square4 As PictureBox
-    Friend WithEvents Square3 As PictureBox
-    Friend WithEvents Square2 As PictureBox
-    Friend WithEvents LeftCell2 As PictureBox
-    Friend WithEvents Square10 As PictureBox
-    Friend WithEvents Square9 As PictureBox
-    Friend WithEvents Square8 As PictureBox
-    Friend WithEvents Square7 As PictureBox
-    Friend WithEvents Square15 As PictureBox
-    Friend WithEvents Square14 As PictureBox
-    Friend WithEvents Square13 As PictureBox
-    Friend WithEvents Square12 As PictureBox
-    Friend WithEvents BoardCell11 As PictureBox
-    Friend WithEvents BoardCell16 As PictureBox
-    Friend WithEvents BoardCell17 As PictureBox
-    Friend WithEvents BoardCellCr1 As PictureBox
-    Friend WithEvents dieImage As PictureBox
+    Friend WithEvents cb2 As PictureBox
+    Friend WithEvents cb1 As PictureBox
+    Friend WithEvents cl1 As PictureBox
+    Friend WithEvents cr2 As PictureBox
+    Friend WithEvents co1 As PictureBox
+    Friend WithEvents co2 As PictureBox
+    Friend WithEvents c18 As PictureBox
+    Friend WithEvents c6 As PictureBox
+    Friend WithEvents c5 As PictureBox
+    Friend WithEvents c4 As PictureBox
+    Friend WithEvents c3 As PictureBox
+    Friend WithEvents c2 As PictureBox
+    Friend WithEvents cl2 As PictureBox
+    Friend WithEvents c10 As PictureBox
+    Friend WithEvents c9 As PictureBox
+    Friend WithEvents c8 As PictureBox
+    Friend WithEvents c7 As PictureBox
+    Friend WithEvents c15 As PictureBox
+    Friend WithEvents c14 As PictureBox
+    Friend WithEvents c13 As PictureBox
+    Friend WithEvents c12 As PictureBox
+    Friend WithEvents c11 As PictureBox
+    Friend WithEvents c16 As PictureBox
+    Friend WithEvents c17 As PictureBox
+    Friend WithEvents cr1 As PictureBox
+    Friend WithEvents die As PictureBox
     Friend WithEvents spinner As PictureBox
     Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents pctCurrPlayer As PictureBox

@@ -24,35 +24,35 @@ Partial Class MainFrm
         Me.pb_stable6 = New System.Windows.Forms.PictureBox()
         Me.pb_stable7 = New System.Windows.Forms.PictureBox()
         Me.pb_stable8 = New System.Windows.Forms.PictureBox()
-        Me.BoardSquare1 = New System.Windows.Forms.PictureBox()
-        Me.BoardSquare20 = New System.Windows.Forms.PictureBox()
-        Me.BoardSquare19 = New System.Windows.Forms.PictureBox()
+        Me.c1 = New System.Windows.Forms.PictureBox()
+        Me.c20 = New System.Windows.Forms.PictureBox()
+        Me.c19 = New System.Windows.Forms.PictureBox()
         Me.cmidden = New System.Windows.Forms.PictureBox()
-        Me.BoardBank2 = New System.Windows.Forms.PictureBox()
-        Me.BoardBank1 = New System.Windows.Forms.PictureBox()
-        Me.BoardLane1 = New System.Windows.Forms.PictureBox()
-        Me.RightCell2 = New System.Windows.Forms.PictureBox()
-        Me.OuterCell1 = New System.Windows.Forms.PictureBox()
-        Me.OuterCell2 = New System.Windows.Forms.PictureBox()
-        Me.Square18 = New System.Windows.Forms.PictureBox()
-        Me.Square6 = New System.Windows.Forms.PictureBox()
-        Me.Square5 = New System.Windows.Forms.PictureBox()
-        Me.Square4 = New System.Windows.Forms.PictureBox()
-        Me.Square3 = New System.Windows.Forms.PictureBox()
-        Me.Square2 = New System.Windows.Forms.PictureBox()
-        Me.LeftCell2 = New System.Windows.Forms.PictureBox()
-        Me.Square10 = New System.Windows.Forms.PictureBox()
-        Me.Square9 = New System.Windows.Forms.PictureBox()
-        Me.Square8 = New System.Windows.Forms.PictureBox()
-        Me.Square7 = New System.Windows.Forms.PictureBox()
-        Me.Square15 = New System.Windows.Forms.PictureBox()
-        Me.Square14 = New System.Windows.Forms.PictureBox()
-        Me.Square13 = New System.Windows.Forms.PictureBox()
-        Me.Square12 = New System.Windows.Forms.PictureBox()
-        Me.BoardCell11 = New System.Windows.Forms.PictureBox()
-        Me.BoardCell16 = New System.Windows.Forms.PictureBox()
-        Me.BoardCell17 = New System.Windows.Forms.PictureBox()
-        Me.BoardCellCr1 = New System.Windows.Forms.PictureBox()
+        Me.cb2 = New System.Windows.Forms.PictureBox()
+        Me.cb1 = New System.Windows.Forms.PictureBox()
+        Me.cl1 = New System.Windows.Forms.PictureBox()
+        Me.cr2 = New System.Windows.Forms.PictureBox()
+        Me.co1 = New System.Windows.Forms.PictureBox()
+        Me.co2 = New System.Windows.Forms.PictureBox()
+        Me.c18 = New System.Windows.Forms.PictureBox()
+        Me.c6 = New System.Windows.Forms.PictureBox()
+        Me.c5 = New System.Windows.Forms.PictureBox()
+        Me.c4 = New System.Windows.Forms.PictureBox()
+        Me.c3 = New System.Windows.Forms.PictureBox()
+        Me.c2 = New System.Windows.Forms.PictureBox()
+        Me.cl2 = New System.Windows.Forms.PictureBox()
+        Me.c10 = New System.Windows.Forms.PictureBox()
+        Me.c9 = New System.Windows.Forms.PictureBox()
+        Me.c8 = New System.Windows.Forms.PictureBox()
+        Me.c7 = New System.Windows.Forms.PictureBox()
+        Me.c15 = New System.Windows.Forms.PictureBox()
+        Me.c14 = New System.Windows.Forms.PictureBox()
+        Me.c13 = New System.Windows.Forms.PictureBox()
+        Me.c12 = New System.Windows.Forms.PictureBox()
+        Me.c11 = New System.Windows.Forms.PictureBox()
+        Me.c16 = New System.Windows.Forms.PictureBox()
+        Me.c17 = New System.Windows.Forms.PictureBox()
+        Me.cr1 = New System.Windows.Forms.PictureBox()
         Me.die = New System.Windows.Forms.PictureBox()
         Me.spinner = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -101,35 +101,35 @@ Partial Class MainFrm
         CType(Me.pb_stable6, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_stable7, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_stable8, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardSquare1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardSquare20, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardSquare19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c19, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cmidden, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardBank2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardBank1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardLane1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RightCell2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.OuterCell1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.OuterCell2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square18, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square6, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square5, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LeftCell2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square10, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square9, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square8, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square7, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square15, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square14, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square13, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Square12, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardCell11, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardCell16, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardCell17, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BoardCellCr1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cb2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cb1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cr2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.co1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.co2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.c17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cr1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.die, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.spinner, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -298,32 +298,32 @@ Partial Class MainFrm
         Me.pb_stable8.TabIndex = 15
         Me.pb_stable8.TabStop = False
         '
-        'BoardSquare1
+        'c1
         '
-        Me.BoardSquare1.BackColor = System.Drawing.Color.Transparent
-        Me.BoardSquare1.Location = New System.Drawing.Point(269, 118)
-        Me.BoardSquare1.Name = "c1"
-        Me.BoardSquare1.Size = New System.Drawing.Size(50, 50)
-        Me.BoardSquare1.TabIndex = 16
-        Me.BoardSquare1.TabStop = False
+        Me.c1.BackColor = System.Drawing.Color.Transparent
+        Me.c1.Location = New System.Drawing.Point(269, 118)
+        Me.c1.Name = "c1"
+        Me.c1.Size = New System.Drawing.Size(50, 50)
+        Me.c1.TabIndex = 16
+        Me.c1.TabStop = False
         '
-        'BoardSquare20
+        'c20
         '
-        Me.BoardSquare20.BackColor = System.Drawing.Color.Transparent
-        Me.BoardSquare20.Location = New System.Drawing.Point(337, 129)
-        Me.BoardSquare20.Name = "c20"
-        Me.BoardSquare20.Size = New System.Drawing.Size(50, 50)
-        Me.BoardSquare20.TabIndex = 17
-        Me.BoardSquare20.TabStop = False
+        Me.c20.BackColor = System.Drawing.Color.Transparent
+        Me.c20.Location = New System.Drawing.Point(337, 129)
+        Me.c20.Name = "c20"
+        Me.c20.Size = New System.Drawing.Size(50, 50)
+        Me.c20.TabIndex = 17
+        Me.c20.TabStop = False
         '
-        'BoardSquare19
+        'c19
         '
-        Me.BoardSquare19.BackColor = System.Drawing.Color.Transparent
-        Me.BoardSquare19.Location = New System.Drawing.Point(400, 160)
-        Me.BoardSquare19.Name = "c19"
-        Me.BoardSquare19.Size = New System.Drawing.Size(50, 50)
-        Me.BoardSquare19.TabIndex = 18
-        Me.BoardSquare19.TabStop = False
+        Me.c19.BackColor = System.Drawing.Color.Transparent
+        Me.c19.Location = New System.Drawing.Point(400, 160)
+        Me.c19.Name = "c19"
+        Me.c19.Size = New System.Drawing.Size(50, 50)
+        Me.c19.TabIndex = 18
+        Me.c19.TabStop = False
         '
         'cmidden
         '
@@ -334,230 +334,230 @@ Partial Class MainFrm
         Me.cmidden.TabIndex = 19
         Me.cmidden.TabStop = False
         '
-        'BoardBank2
+        'cb2
         '
-        Me.BoardBank2.BackColor = System.Drawing.Color.Transparent
-        Me.BoardBank2.Location = New System.Drawing.Point(269, 266)
-        Me.BoardBank2.Name = "cb2"
-        Me.BoardBank2.Size = New System.Drawing.Size(50, 50)
-        Me.BoardBank2.TabIndex = 20
-        Me.BoardBank2.TabStop = False
+        Me.cb2.BackColor = System.Drawing.Color.Transparent
+        Me.cb2.Location = New System.Drawing.Point(269, 266)
+        Me.cb2.Name = "cb2"
+        Me.cb2.Size = New System.Drawing.Size(50, 50)
+        Me.cb2.TabIndex = 20
+        Me.cb2.TabStop = False
         '
-        'BoardBank1
+        'cb1
         '
-        Me.BoardBank1.BackColor = System.Drawing.Color.Transparent
-        Me.BoardBank1.Location = New System.Drawing.Point(269, 193)
-        Me.BoardBank1.Name = "cb1"
-        Me.BoardBank1.Size = New System.Drawing.Size(50, 50)
-        Me.BoardBank1.TabIndex = 21
-        Me.BoardBank1.TabStop = False
+        Me.cb1.BackColor = System.Drawing.Color.Transparent
+        Me.cb1.Location = New System.Drawing.Point(269, 193)
+        Me.cb1.Name = "cb1"
+        Me.cb1.Size = New System.Drawing.Size(50, 50)
+        Me.cb1.TabIndex = 21
+        Me.cb1.TabStop = False
         '
-        'BoardLane1
+        'cl1
         '
-        Me.BoardLane1.BackColor = System.Drawing.Color.Transparent
-        Me.BoardLane1.Location = New System.Drawing.Point(120, 341)
-        Me.BoardLane1.Name = "cl1"
-        Me.BoardLane1.Size = New System.Drawing.Size(50, 50)
-        Me.BoardLane1.TabIndex = 22
-        Me.BoardLane1.TabStop = False
+        Me.cl1.BackColor = System.Drawing.Color.Transparent
+        Me.cl1.Location = New System.Drawing.Point(120, 341)
+        Me.cl1.Name = "cl1"
+        Me.cl1.Size = New System.Drawing.Size(50, 50)
+        Me.cl1.TabIndex = 22
+        Me.cl1.TabStop = False
         '
-        'RightCell2
+        'cr2
         '
-        Me.RightCell2.BackColor = System.Drawing.Color.Transparent
-        Me.RightCell2.Location = New System.Drawing.Point(343, 341)
-        Me.RightCell2.Name = "cr2"
-        Me.RightCell2.Size = New System.Drawing.Size(50, 50)
-        Me.RightCell2.TabIndex = 23
-        Me.RightCell2.TabStop = False
+        Me.cr2.BackColor = System.Drawing.Color.Transparent
+        Me.cr2.Location = New System.Drawing.Point(343, 341)
+        Me.cr2.Name = "cr2"
+        Me.cr2.Size = New System.Drawing.Size(50, 50)
+        Me.cr2.TabIndex = 23
+        Me.cr2.TabStop = False
         '
-        'OuterCell1
+        'co1
         '
-        Me.OuterCell1.BackColor = System.Drawing.Color.Transparent
-        Me.OuterCell1.Location = New System.Drawing.Point(269, 489)
-        Me.OuterCell1.Name = "co1"
-        Me.OuterCell1.Size = New System.Drawing.Size(50, 50)
-        Me.OuterCell1.TabIndex = 24
-        Me.OuterCell1.TabStop = False
+        Me.co1.BackColor = System.Drawing.Color.Transparent
+        Me.co1.Location = New System.Drawing.Point(269, 489)
+        Me.co1.Name = "co1"
+        Me.co1.Size = New System.Drawing.Size(50, 50)
+        Me.co1.TabIndex = 24
+        Me.co1.TabStop = False
         '
-        'OuterCell2
+        'co2
         '
-        Me.OuterCell2.BackColor = System.Drawing.Color.Transparent
-        Me.OuterCell2.Location = New System.Drawing.Point(269, 415)
-        Me.OuterCell2.Name = "co2"
-        Me.OuterCell2.Size = New System.Drawing.Size(50, 50)
-        Me.OuterCell2.TabIndex = 25
-        Me.OuterCell2.TabStop = False
+        Me.co2.BackColor = System.Drawing.Color.Transparent
+        Me.co2.Location = New System.Drawing.Point(269, 415)
+        Me.co2.Name = "co2"
+        Me.co2.Size = New System.Drawing.Size(50, 50)
+        Me.co2.TabIndex = 25
+        Me.co2.TabStop = False
         '
-        'Square18
+        'c18
         '
-        Me.Square18.BackColor = System.Drawing.Color.Transparent
-        Me.Square18.Location = New System.Drawing.Point(449, 210)
-        Me.Square18.Name = "c18"
-        Me.Square18.Size = New System.Drawing.Size(50, 50)
-        Me.Square18.TabIndex = 26
-        Me.Square18.TabStop = False
+        Me.c18.BackColor = System.Drawing.Color.Transparent
+        Me.c18.Location = New System.Drawing.Point(449, 210)
+        Me.c18.Name = "c18"
+        Me.c18.Size = New System.Drawing.Size(50, 50)
+        Me.c18.TabIndex = 26
+        Me.c18.TabStop = False
         '
-        'Square6
+        'c6
         '
-        Me.Square6.BackColor = System.Drawing.Color.Transparent
-        Me.Square6.Location = New System.Drawing.Point(46, 341)
-        Me.Square6.Name = "c6"
-        Me.Square6.Size = New System.Drawing.Size(50, 50)
-        Me.Square6.TabIndex = 27
-        Me.Square6.TabStop = False
+        Me.c6.BackColor = System.Drawing.Color.Transparent
+        Me.c6.Location = New System.Drawing.Point(46, 341)
+        Me.c6.Name = "c6"
+        Me.c6.Size = New System.Drawing.Size(50, 50)
+        Me.c6.TabIndex = 27
+        Me.c6.TabStop = False
         '
-        'Square5
+        'c5
         '
-        Me.Square5.BackColor = System.Drawing.Color.Transparent
-        Me.Square5.Location = New System.Drawing.Point(56, 272)
-        Me.Square5.Name = "c5"
-        Me.Square5.Size = New System.Drawing.Size(50, 50)
-        Me.Square5.TabIndex = 28
-        Me.Square5.TabStop = False
+        Me.c5.BackColor = System.Drawing.Color.Transparent
+        Me.c5.Location = New System.Drawing.Point(56, 272)
+        Me.c5.Name = "c5"
+        Me.c5.Size = New System.Drawing.Size(50, 50)
+        Me.c5.TabIndex = 28
+        Me.c5.TabStop = False
         '
-        'Square4
+        'c4
         '
-        Me.Square4.BackColor = System.Drawing.Color.Transparent
-        Me.Square4.Location = New System.Drawing.Point(88, 210)
-        Me.Square4.Name = "c4"
-        Me.Square4.Size = New System.Drawing.Size(50, 50)
-        Me.Square4.TabIndex = 29
-        Me.Square4.TabStop = False
+        Me.c4.BackColor = System.Drawing.Color.Transparent
+        Me.c4.Location = New System.Drawing.Point(88, 210)
+        Me.c4.Name = "c4"
+        Me.c4.Size = New System.Drawing.Size(50, 50)
+        Me.c4.TabIndex = 29
+        Me.c4.TabStop = False
         '
-        'Square3
+        'c3
         '
-        Me.Square3.BackColor = System.Drawing.Color.Transparent
-        Me.Square3.Location = New System.Drawing.Point(138, 161)
-        Me.Square3.Name = "c3"
-        Me.Square3.Size = New System.Drawing.Size(50, 50)
-        Me.Square3.TabIndex = 30
-        Me.Square3.TabStop = False
+        Me.c3.BackColor = System.Drawing.Color.Transparent
+        Me.c3.Location = New System.Drawing.Point(138, 161)
+        Me.c3.Name = "c3"
+        Me.c3.Size = New System.Drawing.Size(50, 50)
+        Me.c3.TabIndex = 30
+        Me.c3.TabStop = False
         '
-        'Square2
+        'c2
         '
-        Me.Square2.BackColor = System.Drawing.Color.Transparent
-        Me.Square2.Location = New System.Drawing.Point(201, 129)
-        Me.Square2.Name = "c2"
-        Me.Square2.Size = New System.Drawing.Size(50, 50)
-        Me.Square2.TabIndex = 31
-        Me.Square2.TabStop = False
+        Me.c2.BackColor = System.Drawing.Color.Transparent
+        Me.c2.Location = New System.Drawing.Point(201, 129)
+        Me.c2.Name = "c2"
+        Me.c2.Size = New System.Drawing.Size(50, 50)
+        Me.c2.TabIndex = 31
+        Me.c2.TabStop = False
         '
-        'LeftCell2
+        'cl2
         '
-        Me.LeftCell2.BackColor = System.Drawing.Color.Transparent
-        Me.LeftCell2.Location = New System.Drawing.Point(194, 341)
-        Me.LeftCell2.Name = "cl2"
-        Me.LeftCell2.Size = New System.Drawing.Size(50, 50)
-        Me.LeftCell2.TabIndex = 32
-        Me.LeftCell2.TabStop = False
+        Me.cl2.BackColor = System.Drawing.Color.Transparent
+        Me.cl2.Location = New System.Drawing.Point(194, 341)
+        Me.cl2.Name = "cl2"
+        Me.cl2.Size = New System.Drawing.Size(50, 50)
+        Me.cl2.TabIndex = 32
+        Me.cl2.TabStop = False
         '
-        'Square10
+        'c10
         '
-        Me.Square10.BackColor = System.Drawing.Color.Transparent
-        Me.Square10.Location = New System.Drawing.Point(200, 553)
-        Me.Square10.Name = "c10"
-        Me.Square10.Size = New System.Drawing.Size(50, 50)
-        Me.Square10.TabIndex = 33
-        Me.Square10.TabStop = False
+        Me.c10.BackColor = System.Drawing.Color.Transparent
+        Me.c10.Location = New System.Drawing.Point(200, 553)
+        Me.c10.Name = "c10"
+        Me.c10.Size = New System.Drawing.Size(50, 50)
+        Me.c10.TabIndex = 33
+        Me.c10.TabStop = False
         '
-        'Square9
+        'c9
         '
-        Me.Square9.BackColor = System.Drawing.Color.Transparent
-        Me.Square9.Location = New System.Drawing.Point(138, 521)
-        Me.Square9.Name = "c9"
-        Me.Square9.Size = New System.Drawing.Size(50, 50)
-        Me.Square9.TabIndex = 34
-        Me.Square9.TabStop = False
+        Me.c9.BackColor = System.Drawing.Color.Transparent
+        Me.c9.Location = New System.Drawing.Point(138, 521)
+        Me.c9.Name = "c9"
+        Me.c9.Size = New System.Drawing.Size(50, 50)
+        Me.c9.TabIndex = 34
+        Me.c9.TabStop = False
         '
-        'Square8
+        'c8
         '
-        Me.Square8.BackColor = System.Drawing.Color.Transparent
-        Me.Square8.Location = New System.Drawing.Point(88, 471)
-        Me.Square8.Name = "c8"
-        Me.Square8.Size = New System.Drawing.Size(50, 50)
-        Me.Square8.TabIndex = 35
-        Me.Square8.TabStop = False
+        Me.c8.BackColor = System.Drawing.Color.Transparent
+        Me.c8.Location = New System.Drawing.Point(88, 471)
+        Me.c8.Name = "c8"
+        Me.c8.Size = New System.Drawing.Size(50, 50)
+        Me.c8.TabIndex = 35
+        Me.c8.TabStop = False
         '
-        'Square7
+        'c7
         '
-        Me.Square7.BackColor = System.Drawing.Color.Transparent
-        Me.Square7.Location = New System.Drawing.Point(56, 410)
-        Me.Square7.Name = "c7"
-        Me.Square7.Size = New System.Drawing.Size(50, 50)
-        Me.Square7.TabIndex = 36
-        Me.Square7.TabStop = False
+        Me.c7.BackColor = System.Drawing.Color.Transparent
+        Me.c7.Location = New System.Drawing.Point(56, 410)
+        Me.c7.Name = "c7"
+        Me.c7.Size = New System.Drawing.Size(50, 50)
+        Me.c7.TabIndex = 36
+        Me.c7.TabStop = False
         '
-        'Square15
+        'c15
         '
-        Me.Square15.BackColor = System.Drawing.Color.Transparent
-        Me.Square15.Location = New System.Drawing.Point(480, 409)
-        Me.Square15.Name = "c15"
-        Me.Square15.Size = New System.Drawing.Size(50, 50)
-        Me.Square15.TabIndex = 37
-        Me.Square15.TabStop = False
+        Me.c15.BackColor = System.Drawing.Color.Transparent
+        Me.c15.Location = New System.Drawing.Point(480, 409)
+        Me.c15.Name = "c15"
+        Me.c15.Size = New System.Drawing.Size(50, 50)
+        Me.c15.TabIndex = 37
+        Me.c15.TabStop = False
         '
-        'Square14
+        'c14
         '
-        Me.Square14.BackColor = System.Drawing.Color.Transparent
-        Me.Square14.Location = New System.Drawing.Point(449, 472)
-        Me.Square14.Name = "c14"
-        Me.Square14.Size = New System.Drawing.Size(50, 50)
-        Me.Square14.TabIndex = 38
-        Me.Square14.TabStop = False
+        Me.c14.BackColor = System.Drawing.Color.Transparent
+        Me.c14.Location = New System.Drawing.Point(449, 472)
+        Me.c14.Name = "c14"
+        Me.c14.Size = New System.Drawing.Size(50, 50)
+        Me.c14.TabIndex = 38
+        Me.c14.TabStop = False
         '
-        'Square13
+        'c13
         '
-        Me.Square13.BackColor = System.Drawing.Color.Transparent
-        Me.Square13.Location = New System.Drawing.Point(399, 521)
-        Me.Square13.Name = "c13"
-        Me.Square13.Size = New System.Drawing.Size(50, 50)
-        Me.Square13.TabIndex = 39
-        Me.Square13.TabStop = False
+        Me.c13.BackColor = System.Drawing.Color.Transparent
+        Me.c13.Location = New System.Drawing.Point(399, 521)
+        Me.c13.Name = "c13"
+        Me.c13.Size = New System.Drawing.Size(50, 50)
+        Me.c13.TabIndex = 39
+        Me.c13.TabStop = False
         '
-        'Square12
+        'c12
         '
-        Me.Square12.BackColor = System.Drawing.Color.Transparent
-        Me.Square12.Location = New System.Drawing.Point(337, 553)
-        Me.Square12.Name = "c12"
-        Me.Square12.Size = New System.Drawing.Size(50, 50)
-        Me.Square12.TabIndex = 40
-        Me.Square12.TabStop = False
+        Me.c12.BackColor = System.Drawing.Color.Transparent
+        Me.c12.Location = New System.Drawing.Point(337, 553)
+        Me.c12.Name = "c12"
+        Me.c12.Size = New System.Drawing.Size(50, 50)
+        Me.c12.TabIndex = 40
+        Me.c12.TabStop = False
         '
-        'BoardCell11
+        'c11
         '
-        Me.BoardCell11.BackColor = System.Drawing.Color.Transparent
-        Me.BoardCell11.Location = New System.Drawing.Point(269, 563)
-        Me.BoardCell11.Name = "c11"
-        Me.BoardCell11.Size = New System.Drawing.Size(50, 50)
-        Me.BoardCell11.TabIndex = 41
-        Me.BoardCell11.TabStop = False
+        Me.c11.BackColor = System.Drawing.Color.Transparent
+        Me.c11.Location = New System.Drawing.Point(269, 563)
+        Me.c11.Name = "c11"
+        Me.c11.Size = New System.Drawing.Size(50, 50)
+        Me.c11.TabIndex = 41
+        Me.c11.TabStop = False
         '
-        'BoardCell16
+        'c16
         '
-        Me.BoardCell16.BackColor = System.Drawing.Color.Transparent
-        Me.BoardCell16.Location = New System.Drawing.Point(492, 341)
-        Me.BoardCell16.Name = "c16"
-        Me.BoardCell16.Size = New System.Drawing.Size(50, 50)
-        Me.BoardCell16.TabIndex = 42
-        Me.BoardCell16.TabStop = False
+        Me.c16.BackColor = System.Drawing.Color.Transparent
+        Me.c16.Location = New System.Drawing.Point(492, 341)
+        Me.c16.Name = "c16"
+        Me.c16.Size = New System.Drawing.Size(50, 50)
+        Me.c16.TabIndex = 42
+        Me.c16.TabStop = False
         '
-        'BoardCell17
+        'c17
         '
-        Me.BoardCell17.BackColor = System.Drawing.Color.Transparent
-        Me.BoardCell17.Location = New System.Drawing.Point(480, 272)
-        Me.BoardCell17.Name = "c17"
-        Me.BoardCell17.Size = New System.Drawing.Size(50, 50)
-        Me.BoardCell17.TabIndex = 43
-        Me.BoardCell17.TabStop = False
+        Me.c17.BackColor = System.Drawing.Color.Transparent
+        Me.c17.Location = New System.Drawing.Point(480, 272)
+        Me.c17.Name = "c17"
+        Me.c17.Size = New System.Drawing.Size(50, 50)
+        Me.c17.TabIndex = 43
+        Me.c17.TabStop = False
         '
-        'BoardCellCr1
+        'cr1
         '
-        Me.BoardCellCr1.BackColor = System.Drawing.Color.Transparent
-        Me.BoardCellCr1.Location = New System.Drawing.Point(417, 341)
-        Me.BoardCellCr1.Name = "cr1"
-        Me.BoardCellCr1.Size = New System.Drawing.Size(50, 50)
-        Me.BoardCellCr1.TabIndex = 44
-        Me.BoardCellCr1.TabStop = False
+        Me.cr1.BackColor = System.Drawing.Color.Transparent
+        Me.cr1.Location = New System.Drawing.Point(417, 341)
+        Me.cr1.Name = "cr1"
+        Me.cr1.Size = New System.Drawing.Size(50, 50)
+        Me.cr1.TabIndex = 44
+        Me.cr1.TabStop = False
         '
         'die
         '
@@ -853,35 +853,35 @@ Partial Class MainFrm
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.spinner)
         Me.Controls.Add(Me.die)
-        Me.Controls.Add(Me.BoardCellCr1)
-        Me.Controls.Add(Me.BoardCell17)
-        Me.Controls.Add(Me.BoardCell16)
-        Me.Controls.Add(Me.BoardCell11)
-        Me.Controls.Add(Me.Square12)
-        Me.Controls.Add(Me.Square13)
-        Me.Controls.Add(Me.Square14)
-        Me.Controls.Add(Me.Square15)
-        Me.Controls.Add(Me.Square7)
-        Me.Controls.Add(Me.Square8)
-        Me.Controls.Add(Me.Square9)
-        Me.Controls.Add(Me.Square10)
-        Me.Controls.Add(Me.LeftCell2)
-        Me.Controls.Add(Me.Square2)
-        Me.Controls.Add(Me.Square3)
-        Me.Controls.Add(Me.Square4)
-        Me.Controls.Add(Me.Square5)
-        Me.Controls.Add(Me.Square6)
-        Me.Controls.Add(Me.Square18)
-        Me.Controls.Add(Me.OuterCell2)
-        Me.Controls.Add(Me.OuterCell1)
-        Me.Controls.Add(Me.RightCell2)
-        Me.Controls.Add(Me.BoardLane1)
-        Me.Controls.Add(Me.BoardBank1)
-        Me.Controls.Add(Me.BoardBank2)
+        Me.Controls.Add(Me.cr1)
+        Me.Controls.Add(Me.c17)
+        Me.Controls.Add(Me.c16)
+        Me.Controls.Add(Me.c11)
+        Me.Controls.Add(Me.c12)
+        Me.Controls.Add(Me.c13)
+        Me.Controls.Add(Me.c14)
+        Me.Controls.Add(Me.c15)
+        Me.Controls.Add(Me.c7)
+        Me.Controls.Add(Me.c8)
+        Me.Controls.Add(Me.c9)
+        Me.Controls.Add(Me.c10)
+        Me.Controls.Add(Me.cl2)
+        Me.Controls.Add(Me.c2)
+        Me.Controls.Add(Me.c3)
+        Me.Controls.Add(Me.c4)
+        Me.Controls.Add(Me.c5)
+        Me.Controls.Add(Me.c6)
+        Me.Controls.Add(Me.c18)
+        Me.Controls.Add(Me.co2)
+        Me.Controls.Add(Me.co1)
+        Me.Controls.Add(Me.cr2)
+        Me.Controls.Add(Me.cl1)
+        Me.Controls.Add(Me.cb1)
+        Me.Controls.Add(Me.cb2)
         Me.Controls.Add(Me.cmidden)
-        Me.Controls.Add(Me.BoardSquare19)
-        Me.Controls.Add(Me.BoardSquare20)
-        Me.Controls.Add(Me.BoardSquare1)
+        Me.Controls.Add(Me.c19)
+        Me.Controls.Add(Me.c20)
+        Me.Controls.Add(Me.c1)
         Me.Controls.Add(Me.pb_stable8)
         Me.Controls.Add(Me.pb_stable7)
         Me.Controls.Add(Me.pb_stable6)
@@ -919,35 +919,35 @@ Partial Class MainFrm
         CType(Me.pb_stable6, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb_stable7, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb_stable8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardSquare1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardSquare20, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardSquare19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c19, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmidden, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardBank2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardBank1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardLane1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RightCell2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OuterCell1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OuterCell2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square18, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LeftCell2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square10, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square9, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square7, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square15, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square14, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square13, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Square12, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardCell11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardCell16, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardCell17, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BoardCellCr1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cb2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cb1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cr2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.co1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.co2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.c17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cr1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.die, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.spinner, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()

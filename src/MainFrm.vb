@@ -3,8 +3,6 @@ Imports System.Data.SQLite
 Partial Public Class MainFrm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents die As PictureBox
-
     Private Sub MainFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The log folder sits under the application's folder, and each run gets its own file named
         ' from the start time.
@@ -124,141 +122,141 @@ Partial Public Class MainFrm
         GenerateVeldenDefinitie()
     End Sub
 
-    Private Sub cr1_DragEnter(sender As Object, e As DragEventArgs) Handles BoardCellCr1.DragEnter
+    Private Sub cr1_DragEnter(sender As Object, e As DragEventArgs) Handles cr1.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         ' On drag enter the sender is the target cell, not the pawn being dragged.
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub cr1_DragDrop(sender As Object, e As DragEventArgs) Handles BoardCellCr1.DragDrop
+    Private Sub cr1_DragDrop(sender As Object, e As DragEventArgs) Handles cr1.DragDrop
         ' The dragged pawn comes from the drag data. The sender is the cell it is dropped on.
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
     End Sub
 
-    Private Sub cr1_MouseMove(sender As Object, e As MouseEventArgs) Handles BoardCellCr1.MouseMove
+    Private Sub cr1_MouseMove(sender As Object, e As MouseEventArgs) Handles cr1.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub cr1_MouseDown(sender As Object, e As MouseEventArgs) Handles BoardCellCr1.MouseDown
+    Private Sub cr1_MouseDown(sender As Object, e As MouseEventArgs) Handles cr1.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub cr1_MouseEnter(sender As Object, e As EventArgs) Handles BoardCellCr1.MouseEnter
+    Private Sub cr1_MouseEnter(sender As Object, e As EventArgs) Handles cr1.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub cr1MouseLeave(sender As Object, e As EventArgs) Handles BoardCellCr1.MouseLeave
+    Private Sub cr1MouseLeave(sender As Object, e As EventArgs) Handles cr1.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub cr1_DragLeave(sender As Object, e As EventArgs) Handles BoardCellCr1.DragLeave
+    Private Sub cr1_DragLeave(sender As Object, e As EventArgs) Handles cr1.DragLeave
         ' The cell is passed explicitly, so the shared handler needs no cast of the sender.
-        DoBoardDragLeave(sender, e, (BoardCellCr1))
+        DoBoardDragLeave(sender, e, (cr1))
     End Sub
 
-    Private Sub c17_DragEnter(sender As Object, e As DragEventArgs) Handles BoardCell17.DragEnter
+    Private Sub c17_DragEnter(sender As Object, e As DragEventArgs) Handles c17.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub c17_DragDrop(sender As Object, e As DragEventArgs) Handles BoardCell17.DragDrop
+    Private Sub c17_DragDrop(sender As Object, e As DragEventArgs) Handles c17.DragDrop
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
     End Sub
 
-    Private Sub c17_MouseMove(sender As Object, e As MouseEventArgs) Handles BoardCell17.MouseMove
+    Private Sub c17_MouseMove(sender As Object, e As MouseEventArgs) Handles c17.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c17_MouseDown(sender As Object, e As MouseEventArgs) Handles BoardCell17.MouseDown
+    Private Sub c17_MouseDown(sender As Object, e As MouseEventArgs) Handles c17.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c17_MouseEnter(sender As Object, e As EventArgs) Handles BoardCell17.MouseEnter
+    Private Sub c17_MouseEnter(sender As Object, e As EventArgs) Handles c17.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c17MouseLeave(sender As Object, e As EventArgs) Handles BoardCell17.MouseLeave
+    Private Sub c17MouseLeave(sender As Object, e As EventArgs) Handles c17.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c17_DragLeave(sender As Object, e As EventArgs) Handles BoardCell17.DragLeave
-        DoBoardDragLeave(sender, e, (BoardCell17))
+    Private Sub c17_DragLeave(sender As Object, e As EventArgs) Handles c17.DragLeave
+        DoBoardDragLeave(sender, e, (c17))
     End Sub
 
-    Private Sub c16_DragEnter(sender As Object, e As DragEventArgs) Handles BoardCell16.DragEnter
+    Private Sub c16_DragEnter(sender As Object, e As DragEventArgs) Handles c16.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub c16_DragDrop(sender As Object, e As DragEventArgs) Handles BoardCell16.DragDrop
+    Private Sub c16_DragDrop(sender As Object, e As DragEventArgs) Handles c16.DragDrop
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
     End Sub
 
-    Private Sub c16_MouseMove(sender As Object, e As MouseEventArgs) Handles BoardCell16.MouseMove
+    Private Sub c16_MouseMove(sender As Object, e As MouseEventArgs) Handles c16.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c16_MouseDown(sender As Object, e As MouseEventArgs) Handles BoardCell16.MouseDown
+    Private Sub c16_MouseDown(sender As Object, e As MouseEventArgs) Handles c16.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c16_MouseEnter(sender As Object, e As EventArgs) Handles BoardCell16.MouseEnter
+    Private Sub c16_MouseEnter(sender As Object, e As EventArgs) Handles c16.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c16MouseLeave(sender As Object, e As EventArgs) Handles BoardCell16.MouseLeave
+    Private Sub c16MouseLeave(sender As Object, e As EventArgs) Handles c16.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c16_DragLeave(sender As Object, e As EventArgs) Handles BoardCell16.DragLeave
-        DoBoardDragLeave(sender, e, (BoardCell16))
+    Private Sub c16_DragLeave(sender As Object, e As EventArgs) Handles c16.DragLeave
+        DoBoardDragLeave(sender, e, (c16))
     End Sub
 
 
-    Private Sub c11_DragEnter(sender As Object, e As DragEventArgs) Handles BoardCell11.DragEnter
+    Private Sub c11_DragEnter(sender As Object, e As DragEventArgs) Handles c11.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub c11_DragDrop(sender As Object, e As DragEventArgs) Handles BoardCell11.DragDrop
+    Private Sub c11_DragDrop(sender As Object, e As DragEventArgs) Handles c11.DragDrop
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
     End Sub
 
-    Private Sub c11_MouseMove(sender As Object, e As MouseEventArgs) Handles BoardCell11.MouseMove
+    Private Sub c11_MouseMove(sender As Object, e As MouseEventArgs) Handles c11.MouseMove
         DoBoardMouseMove(sender, e)
     End Sub
 
-    Private Sub c11_MouseDown(sender As Object, e As MouseEventArgs) Handles BoardCell11.MouseDown
+    Private Sub c11_MouseDown(sender As Object, e As MouseEventArgs) Handles c11.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
 
-    Private Sub c11_MouseEnter(sender As Object, e As EventArgs) Handles BoardCell11.MouseEnter
+    Private Sub c11_MouseEnter(sender As Object, e As EventArgs) Handles c11.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
 
-    Private Sub c11MouseLeave(sender As Object, e As EventArgs) Handles BoardCell11.MouseLeave
+    Private Sub c11MouseLeave(sender As Object, e As EventArgs) Handles c11.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
 
-    Private Sub c11_DragLeave(sender As Object, e As EventArgs) Handles BoardCell11.DragLeave
-        DoBoardDragLeave(sender, e, (BoardCell11))
+    Private Sub c11_DragLeave(sender As Object, e As EventArgs) Handles c11.DragLeave
+        DoBoardDragLeave(sender, e, (c11))
     End Sub
 
 
-    Private Sub c12_DragEnter(sender As Object, e As DragEventArgs) Handles Square12.DragEnter
+    Private Sub c12_DragEnter(sender As Object, e As DragEventArgs) Handles c12.DragEnter
         Dim sPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragEnter(sender, e, sPicBox)
     End Sub
 
-    Private Sub c12_DragDrop(sender As Object, e As DragEventArgs) Handles Square12.DragDrop
+    Private Sub c12_DragDrop(sender As Object, e As DragEventArgs) Handles c12.DragDrop
         Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
         Dim tPicBox As PictureBox = CType(sender, PictureBox)
         DoBoardDragDrop(sender, e, sPicBox, tPicBox)
