@@ -28,27 +28,21 @@ Partial Public Class MainFrm
     Private Sub c12_DragLeave(sender As Object, e As EventArgs) Handles c12.DragLeave
         ' DragLeave gives no drag data, so the square comes from its own field. This handler lists
         ' only c12, so the field is the same object as sender.
-        Dim board As PictureBox = c12
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c12))
     End Sub
 
     Private Sub c13_DragEnter(sender As Object, e As DragEventArgs) Handles c13.DragEnter
-        ' On drag-enter, board is the square under the cursor, not the piece being dragged.
-        ' Windows Forms raises DragDrop on this square only if the drag-enter step leaves e.Effect
-        ' at something other than None.
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        ' On drag-enter, the cell passed on is the square under the cursor, not the piece being
+        ' dragged. Windows Forms raises DragDrop on this square only if the drag-enter step leaves
+        ' e.Effect at something other than None.
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c13_DragDrop(sender As Object, e As DragEventArgs) Handles c13.DragDrop
-        ' Here board is the PictureBox carried in the drag data, and target is the square it lands
-        ' on. This is the reverse of drag-enter, where board is the square itself. If the data
-        ' holds no PictureBox, GetData returns Nothing and DirectCast passes Nothing through.
-        ' DoBoardDragDrop then receives board = Nothing instead of an exception being raised here.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        ' DirectCast throws InvalidCastException if sender is not a PictureBox. Each declared
-        ' square this handler lists is one, so the cast holds for them.
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' Here the source is the PictureBox carried in the drag data, and the target is the square
+        ' it lands on. This is the reverse of drag-enter, where the square itself is passed. If the
+        ' data holds no PictureBox, GetData returns Nothing and DoBoardDragDrop receives Nothing as
+        ' the source.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c13_MouseMove(sender As Object, e As MouseEventArgs) Handles c13.MouseMove
         DoBoardMouseMove(sender, e)
@@ -69,22 +63,18 @@ Partial Public Class MainFrm
     Private Sub c13_DragLeave(sender As Object, e As EventArgs) Handles c13.DragLeave
         ' As with c12, the field stands in for sender because DragLeave carries no data to
         ' read a square from.
-        Dim board As PictureBox = c13
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c13))
     End Sub
 
 
     Private Sub c14_DragEnter(sender As Object, e As DragEventArgs) Handles c14.DragEnter
-        ' The square itself is passed as board, the same as for every other drag-enter.
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        ' The square itself is passed as the cell, the same as for every other drag-enter.
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c14_DragDrop(sender As Object, e As DragEventArgs) Handles c14.DragDrop
-        ' board is the dragged PictureBox from the drag data, not this square. It is Nothing when
-        ' the data holds no PictureBox.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source is the dragged PictureBox from the drag data, not this square. It is Nothing
+        ' when the data holds no PictureBox.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c14_MouseMove(sender As Object, e As MouseEventArgs) Handles c14.MouseMove
         DoBoardMouseMove(sender, e)
@@ -100,20 +90,16 @@ Partial Public Class MainFrm
     End Sub
     Private Sub c14_DragLeave(sender As Object, e As EventArgs) Handles c14.DragLeave
         ' The field is used because this handler serves only c14, so it matches sender.
-        Dim board As PictureBox = c14
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c14))
     End Sub
 
     Private Sub c15_DragEnter(sender As Object, e As DragEventArgs) Handles c15.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c15_DragDrop(sender As Object, e As DragEventArgs) Handles c15.DragDrop
-        ' board comes from the drag data and target is this square. Keep the two in this order
-        ' when calling DoBoardDragDrop.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source comes from the drag data and the target is this square. Keep the two in this
+        ' order when calling DoBoardDragDrop.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c15_MouseMove(sender As Object, e As MouseEventArgs) Handles c15.MouseMove
         DoBoardMouseMove(sender, e)
@@ -130,21 +116,17 @@ Partial Public Class MainFrm
     Private Sub c15_DragLeave(sender As Object, e As EventArgs) Handles c15.DragLeave
         ' Same rule as the other squares: the square's own field is passed, since DragLeave has no
         ' data.
-        Dim board As PictureBox = c15
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c15))
     End Sub
 
 
     Private Sub c7_DragEnter(sender As Object, e As DragEventArgs) Handles c7.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c7_DragDrop(sender As Object, e As DragEventArgs) Handles c7.DragDrop
-        ' board is the dragged PictureBox and target is c7. Swapping them would hand the
+        ' The source is the dragged PictureBox and the target is c7. Swapping them would hand the
         ' shared logic the landing square as the piece.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c7_MouseMove(sender As Object, e As MouseEventArgs) Handles c7.MouseMove
         DoBoardMouseMove(sender, e)
@@ -160,19 +142,15 @@ Partial Public Class MainFrm
     End Sub
     Private Sub c7_DragLeave(sender As Object, e As EventArgs) Handles c7.DragLeave
         ' The field matches sender here because the Handles clause names only c7.
-        Dim board As PictureBox = c7
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c7))
     End Sub
     Private Sub c8_DragEnter(sender As Object, e As DragEventArgs) Handles c8.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c8_DragDrop(sender As Object, e As DragEventArgs) Handles c8.DragDrop
-        ' The drag data, not sender, supplies board. A drop carrying no PictureBox arrives as
+        ' The drag data, not sender, supplies the source. A drop carrying no PictureBox arrives as
         ' Nothing.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c8_MouseMove(sender As Object, e As MouseEventArgs) Handles c8.MouseMove
         DoBoardMouseMove(sender, e)
@@ -187,19 +165,15 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c8_DragLeave(sender As Object, e As EventArgs) Handles c8.DragLeave
-        Dim board As PictureBox = c8
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c8))
     End Sub
     Private Sub c9_DragEnter(sender As Object, e As DragEventArgs) Handles c9.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c9_DragDrop(sender As Object, e As DragEventArgs) Handles c9.DragDrop
-        ' board is the dragged PictureBox and target is c9. The same pattern holds for every
-        ' DragDrop handler.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source is the dragged PictureBox and the target is c9. The same pattern holds for
+        ' every DragDrop handler.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c9_MouseMove(sender As Object, e As MouseEventArgs) Handles c9.MouseMove
         DoBoardMouseMove(sender, e)
@@ -214,18 +188,14 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c9_DragLeave(sender As Object, e As EventArgs) Handles c9.DragLeave
-        Dim board As PictureBox = c9
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c9))
     End Sub
     Private Sub c10_DragEnter(sender As Object, e As DragEventArgs) Handles c10.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c10_DragDrop(sender As Object, e As DragEventArgs) Handles c10.DragDrop
-        ' As elsewhere, board may be Nothing if the drag data lacks a PictureBox.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' As elsewhere, the source may be Nothing if the drag data lacks a PictureBox.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c10_MouseMove(sender As Object, e As MouseEventArgs) Handles c10.MouseMove
         DoBoardMouseMove(sender, e)
@@ -242,21 +212,17 @@ Partial Public Class MainFrm
     Private Sub c10_DragLeave(sender As Object, e As EventArgs) Handles c10.DragLeave
         ' If this handler is ever made to serve several squares, sender must replace the fixed
         ' field. Otherwise every square would report c10.
-        Dim board As PictureBox = c10
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c10))
     End Sub
 
 
     Private Sub cl2_DragEnter(sender As Object, e As DragEventArgs) Handles cl2.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub cl2_DragDrop(sender As Object, e As DragEventArgs) Handles cl2.DragDrop
-        ' board is read from the drag data and target is cl2, which has the same roles as
+        ' The source is read from the drag data and the target is cl2, which has the same roles as
         ' the numbered squares.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub cl2_MouseMove(sender As Object, e As MouseEventArgs) Handles cl2.MouseMove
         DoBoardMouseMove(sender, e)
@@ -272,19 +238,15 @@ Partial Public Class MainFrm
     End Sub
     Private Sub cl2_DragLeave(sender As Object, e As EventArgs) Handles cl2.DragLeave
         ' This is the fixed field of the one control this handler serves.
-        Dim board As PictureBox = cl2
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (cl2))
     End Sub
 
     Private Sub c2_DragEnter(sender As Object, e As DragEventArgs) Handles c2.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c2_DragDrop(sender As Object, e As DragEventArgs) Handles c2.DragDrop
-        ' board is the dragged PictureBox, which may be Nothing, and target is c2.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source is the dragged PictureBox, which may be Nothing, and the target is c2.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c2_MouseMove(sender As Object, e As MouseEventArgs) Handles c2.MouseMove
         DoBoardMouseMove(sender, e)
@@ -299,20 +261,16 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c2_DragLeave(sender As Object, e As EventArgs) Handles c2.DragLeave
-        Dim board As PictureBox = c2
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c2))
     End Sub
 
     Private Sub c3_DragEnter(sender As Object, e As DragEventArgs) Handles c3.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c3_DragDrop(sender As Object, e As DragEventArgs) Handles c3.DragDrop
-        ' board comes from the drag data and target from sender. The order of the arguments
+        ' The source comes from the drag data and the target from sender. The order of the arguments
         ' matters to DoBoardDragDrop.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c3_MouseMove(sender As Object, e As MouseEventArgs) Handles c3.MouseMove
         DoBoardMouseMove(sender, e)
@@ -327,19 +285,15 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c3_DragLeave(sender As Object, e As EventArgs) Handles c3.DragLeave
-        Dim board As PictureBox = c3
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c3))
     End Sub
 
     Private Sub c4_DragEnter(sender As Object, e As DragEventArgs) Handles c4.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c4_DragDrop(sender As Object, e As DragEventArgs) Handles c4.DragDrop
-        ' Same roles: board is the dragged PictureBox and target is c4.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' Same roles: the source is the dragged PictureBox and the target is c4.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c4_MouseMove(sender As Object, e As MouseEventArgs) Handles c4.MouseMove
         DoBoardMouseMove(sender, e)
@@ -354,19 +308,15 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c4_DragLeave(sender As Object, e As EventArgs) Handles c4.DragLeave
-        Dim board As PictureBox = c4
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c4))
     End Sub
 
     Private Sub c5_DragEnter(sender As Object, e As DragEventArgs) Handles c5.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c5_DragDrop(sender As Object, e As DragEventArgs) Handles c5.DragDrop
-        ' Same roles: board is the dragged PictureBox and target is c5.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' Same roles: the source is the dragged PictureBox and the target is c5.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c5_MouseMove(sender As Object, e As MouseEventArgs) Handles c5.MouseMove
         DoBoardMouseMove(sender, e)
@@ -381,20 +331,16 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c5_DragLeave(sender As Object, e As EventArgs) Handles c5.DragLeave
-        Dim board As PictureBox = c5
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c5))
     End Sub
 
 
     Private Sub c6_DragEnter(sender As Object, e As DragEventArgs) Handles c6.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c6_DragDrop(sender As Object, e As DragEventArgs) Handles c6.DragDrop
-        ' Same roles: board is the dragged PictureBox and target is c6.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' Same roles: the source is the dragged PictureBox and the target is c6.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c6_MouseMove(sender As Object, e As MouseEventArgs) Handles c6.MouseMove
         DoBoardMouseMove(sender, e)
@@ -409,19 +355,15 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c6_DragLeave(sender As Object, e As EventArgs) Handles c6.DragLeave
-        Dim board As PictureBox = c6
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c6))
     End Sub
 
     Private Sub c18_DragEnter(sender As Object, e As DragEventArgs) Handles c18.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub c18_DragDrop(sender As Object, e As DragEventArgs) Handles c18.DragDrop
-        ' Same roles: board is the dragged PictureBox and target is c18.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' Same roles: the source is the dragged PictureBox and the target is c18.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub c18_MouseMove(sender As Object, e As MouseEventArgs) Handles c18.MouseMove
         DoBoardMouseMove(sender, e)
@@ -436,21 +378,17 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub c18_DragLeave(sender As Object, e As EventArgs) Handles c18.DragLeave
-        Dim board As PictureBox = c18
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (c18))
     End Sub
 
 
     Private Sub co2_DragEnter(sender As Object, e As DragEventArgs) Handles co2.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub co2_DragDrop(sender As Object, e As DragEventArgs) Handles co2.DragDrop
-        ' board comes from the drag data and target is co2. A drop with no PictureBox
-        ' passes board as Nothing.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source comes from the drag data and the target is co2. A drop with no PictureBox
+        ' passes the source as Nothing.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub co2_MouseMove(sender As Object, e As MouseEventArgs) Handles co2.MouseMove
         DoBoardMouseMove(sender, e)
@@ -466,20 +404,16 @@ Partial Public Class MainFrm
     End Sub
     Private Sub co2_DragLeave(sender As Object, e As EventArgs) Handles co2.DragLeave
         ' The field is used because this handler serves only co2, so it matches sender.
-        Dim board As PictureBox = co2
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (co2))
     End Sub
 
     Private Sub co1_DragEnter(sender As Object, e As DragEventArgs) Handles co1.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub co1_DragDrop(sender As Object, e As DragEventArgs) Handles co1.DragDrop
-        ' board comes from the drag data and target is co1, following the same pattern as
+        ' The source comes from the drag data and the target is co1, following the same pattern as
         ' the squares.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub co1_MouseMove(sender As Object, e As MouseEventArgs) Handles co1.MouseMove
         DoBoardMouseMove(sender, e)
@@ -494,21 +428,17 @@ Partial Public Class MainFrm
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub co1_DragLeave(sender As Object, e As EventArgs) Handles co1.DragLeave
-        Dim board As PictureBox = co1
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (co1))
     End Sub
 
 
     Private Sub cr2_DragEnter(sender As Object, e As DragEventArgs) Handles cr2.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub cr2_DragDrop(sender As Object, e As DragEventArgs) Handles cr2.DragDrop
-        ' board comes from the drag data and target is cr2, following the same pattern as
+        ' The source comes from the drag data and the target is cr2, following the same pattern as
         ' the squares.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
     Private Sub cr2_MouseMove(sender As Object, e As MouseEventArgs) Handles cr2.MouseMove
         DoBoardMouseMove(sender, e)
@@ -524,23 +454,19 @@ Partial Public Class MainFrm
     End Sub
     Private Sub cr2_DragLeave(sender As Object, e As EventArgs) Handles cr2.DragLeave
         ' The field equals sender because the Handles clause names only cr2.
-        Dim board As PictureBox = cr2
-        DoBoardDragLeave(sender, e, board)
+        DoBoardDragLeave(sender, e, (cr2))
     End Sub
     ''' <summary>
     ''' This file routes only drag-enter and drop for cl1. As with the squares, the sender itself is
-    ''' passed as board.
+    ''' passed as the cell.
     ''' </summary>
     Private Sub cl1_DragEnter(sender As Object, e As DragEventArgs) Handles cl1.DragEnter
-        Dim board = DirectCast(sender, PictureBox)
-        DoBoardDragEnter(sender, e, board)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
     Private Sub cl1_DragDrop(sender As Object, e As DragEventArgs) Handles cl1.DragDrop
-        ' board is the dragged PictureBox from the drag data and target is cl1. board is Nothing
-        ' when the data holds no PictureBox.
-        Dim board = DirectCast(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim target = DirectCast(sender, PictureBox)
-        DoBoardDragDrop(sender, e, board, target)
+        ' The source is the dragged PictureBox from the drag data and the target is cl1. It is
+        ' Nothing when the data holds no PictureBox.
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
 End Class

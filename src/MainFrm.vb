@@ -123,16 +123,13 @@ Partial Public Class MainFrm
     End Sub
 
     Private Sub cr1_DragEnter(sender As Object, e As DragEventArgs) Handles cr1.DragEnter
-        Dim sPicBox As PictureBox = CType(sender, PictureBox)
         ' On drag enter the sender is the target cell, not the pawn being dragged.
-        DoBoardDragEnter(sender, e, sPicBox)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
 
     Private Sub cr1_DragDrop(sender As Object, e As DragEventArgs) Handles cr1.DragDrop
         ' The dragged pawn comes from the drag data. The sender is the cell it is dropped on.
-        Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim tPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragDrop(sender, e, sPicBox, tPicBox)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
     Private Sub cr1_MouseMove(sender As Object, e As MouseEventArgs) Handles cr1.MouseMove
@@ -157,14 +154,11 @@ Partial Public Class MainFrm
     End Sub
 
     Private Sub c17_DragEnter(sender As Object, e As DragEventArgs) Handles c17.DragEnter
-        Dim sPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragEnter(sender, e, sPicBox)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
 
     Private Sub c17_DragDrop(sender As Object, e As DragEventArgs) Handles c17.DragDrop
-        Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim tPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragDrop(sender, e, sPicBox, tPicBox)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
     Private Sub c17_MouseMove(sender As Object, e As MouseEventArgs) Handles c17.MouseMove
@@ -188,14 +182,11 @@ Partial Public Class MainFrm
     End Sub
 
     Private Sub c16_DragEnter(sender As Object, e As DragEventArgs) Handles c16.DragEnter
-        Dim sPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragEnter(sender, e, sPicBox)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
 
     Private Sub c16_DragDrop(sender As Object, e As DragEventArgs) Handles c16.DragDrop
-        Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim tPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragDrop(sender, e, sPicBox, tPicBox)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
     Private Sub c16_MouseMove(sender As Object, e As MouseEventArgs) Handles c16.MouseMove
@@ -220,14 +211,11 @@ Partial Public Class MainFrm
 
 
     Private Sub c11_DragEnter(sender As Object, e As DragEventArgs) Handles c11.DragEnter
-        Dim sPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragEnter(sender, e, sPicBox)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
 
     Private Sub c11_DragDrop(sender As Object, e As DragEventArgs) Handles c11.DragDrop
-        Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim tPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragDrop(sender, e, sPicBox, tPicBox)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
     Private Sub c11_MouseMove(sender As Object, e As MouseEventArgs) Handles c11.MouseMove
@@ -252,14 +240,11 @@ Partial Public Class MainFrm
 
 
     Private Sub c12_DragEnter(sender As Object, e As DragEventArgs) Handles c12.DragEnter
-        Dim sPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragEnter(sender, e, sPicBox)
+        DoBoardDragEnter(sender, e, sender)
     End Sub
 
     Private Sub c12_DragDrop(sender As Object, e As DragEventArgs) Handles c12.DragDrop
-        Dim sPicBox As PictureBox = CType(e.Data.GetData(GetType(PictureBox)), PictureBox)
-        Dim tPicBox As PictureBox = CType(sender, PictureBox)
-        DoBoardDragDrop(sender, e, sPicBox, tPicBox)
+        DoBoardDragDrop(sender, e, e.Data.GetData(GetType(PictureBox)), sender)
     End Sub
 
 End Class

@@ -291,7 +291,7 @@ Module MainMod
             MainFrm.highlight1.Parent = MainFrm.park
             MainFrm.highlight2.Visible = False
             MainFrm.highlight2.Parent = MainFrm.park
-            CType(pb_sender, System.Windows.Forms.PictureBox).Select()
+            pb_sender.Select()
 
             ' Check for winner
             '   Only if Status is a Game actually playing
@@ -468,7 +468,6 @@ Module MainMod
     End Sub
 
     Public Sub DoBoardMouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim clickedPictureBox As PictureBox = CType(sender, PictureBox)
     End Sub
 
     Public Sub DoBoardDragEnter(ByRef sender As Object, ByRef e As System.Windows.Forms.DragEventArgs, pb As PictureBox)
@@ -574,11 +573,6 @@ Module MainMod
             Dim beginpositievert As Long = MainFrm.pb_temp.Location.Y
             Dim eindpositiehor As Long = Bestemming.Location.X
             Dim eindpositievert As Long = Bestemming.Location.Y
-
-            beginpositiehor = MainFrm.pb_temp.Location.X
-            beginpositievert = MainFrm.pb_temp.Location.Y
-            eindpositiehor = Bestemming.Location.X
-            eindpositievert = Bestemming.Location.Y
 
             Dim RangeX As Single
             Dim RangeY As Single
@@ -771,8 +765,7 @@ Module MainMod
     End Sub
 
     Function GetErrorLineNumber(ByRef ex As Exception) As String
-        Dim trace As StackTrace = New StackTrace(True)
-        trace = New StackTrace(ex, True)
+        Dim trace As StackTrace = New StackTrace(ex, True)
         ' Frame 0 of the exception's trace is where it was thrown. The number is 0 when no line
         ' information is available.
         GetErrorLineNumber = "Error at Line: " & trace.GetFrame(0).GetFileLineNumber().ToString
