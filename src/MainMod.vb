@@ -27,7 +27,7 @@ Module MainMod
             GetPossibleMoves()
 
             ' Check for COM-Opponent
-            If (PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent") Then
+            If (PlayerSequence(CurrentPlayer).myTypeOfPlayer = ComputerOpponent) Then
                 ' The computer always plays PossibleMoves(0), so this analysis call decides which
                 ' move is made.
                 Select Case PlayerSequence(CurrentPlayer).myColor
@@ -80,20 +80,10 @@ Module MainMod
             ' exception is not rethrown.
             If (Debugrun) Then
                 WriteLog("------ERROR DUMP------")
-            End If
-            If (Debugrun) Then
                 WriteLog("[ProcessThisTurn] Error")
-            End If
-            If (Debugrun) Then
                 WriteLog(GetErrorLineNumber(ex))
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.Message)
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.StackTrace)
-            End If
-            If (Debugrun) Then
                 WriteLog("----------------------")
             End If
             MsgBox("[ProcessThisTurn] Error: " & ex.Message)
@@ -120,11 +110,11 @@ Module MainMod
         MainFrm.spinner.Image = graphics.spinner_enabled.Image
         Select Case PlayerSequence(CurrentPlayer).myTypeOfPlayer
 
-            Case "Human Opponent"
+            Case HumanOpponent
                 MainFrm.txt_info.Text = PlayerSequence(CurrentPlayer).myAlias & ", move the Spinner-Die."
                 Bericht(PlayerSequence(CurrentPlayer).myAlias & ", move the Spinner-Die.")
 
-            Case "Computer Opponent"
+            Case ComputerOpponent
                 MainFrm.txt_info.Text = "Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " moves the Spinner-Die."
                 Bericht("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " moves the Spinner-Die.")
                 ' Fire the spinner
@@ -145,8 +135,7 @@ Module MainMod
     Public Sub DoBoardMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
             Dim clickedPictureBox As PictureBox = CType(sender, PictureBox)
-            If Not MouseIsDown Then
-            Else
+            If MouseIsDown Then
                 ' All board and stable cells refuse drops first. Then only the source and the
                 ' legal destinations accept one.
                 DisAllowDropInALL()
@@ -187,20 +176,10 @@ Module MainMod
         Catch ex As Exception
             If (Debugrun) Then
                 WriteLog("------ERROR DUMP------")
-            End If
-            If (Debugrun) Then
                 WriteLog("[DoBoardMouseMove] Error")
-            End If
-            If (Debugrun) Then
                 WriteLog(GetErrorLineNumber(ex))
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.Message)
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.StackTrace)
-            End If
-            If (Debugrun) Then
                 WriteLog("----------------------")
             End If
             MsgBox("[DoBoardMouseMove] Error: " & ex.Message)
@@ -336,12 +315,12 @@ Module MainMod
                 MainFrm.spinner.Enabled = True
                 MainFrm.spinner.Image = graphics.spinner_enabled.Image
                 Select Case PlayerSequence(CurrentPlayer).myTypeOfPlayer
-                    Case "Human Opponent"
+                    Case HumanOpponent
                         MainFrm.txt_info.Text = PlayerSequence(CurrentPlayer).myAlias & ", move the Spinner-Die."
                         Bericht(PlayerSequence(CurrentPlayer).myAlias & ", move the Spinner-Die.")
                     ' The computer's next spin is started by calling the spinner handler directly,
                     ' inside this call.
-                    Case "Computer Opponent"
+                    Case ComputerOpponent
                         MainFrm.txt_info.Text = "Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " moves the Spinner-Die."
                         Bericht("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " moves the Spinner-Die.")
                         ' Fire the spinner
@@ -357,20 +336,10 @@ Module MainMod
         Catch ex As Exception
             If (Debugrun) Then
                 WriteLog("------ERROR DUMP------")
-            End If
-            If (Debugrun) Then
                 WriteLog("[DoBoardDragDrop] Error")
-            End If
-            If (Debugrun) Then
                 WriteLog(GetErrorLineNumber(ex))
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.Message)
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.StackTrace)
-            End If
-            If (Debugrun) Then
                 WriteLog("----------------------")
             End If
             MsgBox("[DoBoardDragDrop] Error: " & ex.Message)
@@ -446,20 +415,10 @@ Module MainMod
         Catch ex As Exception
             If (Debugrun) Then
                 WriteLog("------ERROR DUMP------")
-            End If
-            If (Debugrun) Then
                 WriteLog("[DoBoardMouseDown] Error")
-            End If
-            If (Debugrun) Then
                 WriteLog(GetErrorLineNumber(ex))
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.Message)
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.StackTrace)
-            End If
-            If (Debugrun) Then
                 WriteLog("----------------------")
             End If
             MsgBox("[DoBoardMouseDown] Error: " & ex.Message)
@@ -642,20 +601,10 @@ Module MainMod
         Catch ex As Exception
             If (Debugrun) Then
                 WriteLog("------ERROR DUMP------")
-            End If
-            If (Debugrun) Then
                 WriteLog("[MoveFromA2B] Error")
-            End If
-            If (Debugrun) Then
                 WriteLog(GetErrorLineNumber(ex))
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.Message)
-            End If
-            If (Debugrun) Then
                 WriteLog(ex.StackTrace)
-            End If
-            If (Debugrun) Then
                 WriteLog("----------------------")
             End If
             MsgBox("[MoveFromA2B] Error: " & ex.Message)
